@@ -1,0 +1,14 @@
+Public Class Form1
+    Inherits Form
+
+    Friend cmbDisplay As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList}
+    Friend cmbView As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Top = 30}
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Controls.AddRange({cmbDisplay, cmbView})
+        For Each s In Screen.AllScreens
+            cmbDisplay.Items.Add(s.DeviceName)
+        Next
+        cmbView.Items.AddRange({"Fit page", "Fit width"})
+    End Sub
+End Class
