@@ -10,5 +10,13 @@ Public Class Form1
             cmbDisplay.Items.Add(s.DeviceName)
         Next
         cmbView.Items.AddRange({"Fit page", "Fit width"})
+        cmbDisplay.SelectedIndex = My.Settings.cmbDisplaySelectedIndex
+        cmbView.SelectedIndex = My.Settings.cmbView
+    End Sub
+
+    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        My.Settings.cmbDisplaySelectedIndex = cmbDisplay.SelectedIndex
+        My.Settings.cmbView = cmbView.SelectedIndex
+        My.Settings.Save()
     End Sub
 End Class

@@ -7,4 +7,22 @@ Public Class Form1Tests
             Assert.Equal({"Fit page", "Fit width"}, f.cmbView.Items.Cast(Of String))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub RemembersChoices()
+        Settings.Default.cmbDisplaySelectedIndex = 0
+        Dim view = 1 - Settings.Default.cmbView
+        Using f As New Form1
+            f.Show()
+            f.cmbDisplay.SelectedIndex = 1
+            f.cmbView.SelectedIndex = view
+            f.Close()
+        End Using
+        Settings.Default.Reload()
+        Using f As New Form1
+            f.Show()
+            Assert.Equal(1, f.cmbDisplay.SelectedIndex)
+            Assert.Equal(view, f.cmbView.SelectedIndex)
+        End Using
+    End Sub
 End Class
