@@ -11,18 +11,19 @@ Public Class Form1Tests
     <Fact>
     Public Sub RemembersChoices()
         Settings.Default.cmbDisplaySelectedIndex = 0
-        Dim view = 1 - Settings.Default.cmbView
+        Settings.Default.cmbView = 0
+        Settings.Default.Save()
         Using f As New Form1
             f.Show()
             f.cmbDisplay.SelectedIndex = 1
-            f.cmbView.SelectedIndex = view
+            f.cmbView.SelectedIndex = 1
             f.Close()
         End Using
         Settings.Default.Reload()
         Using f As New Form1
             f.Show()
             Assert.Equal(1, f.cmbDisplay.SelectedIndex)
-            Assert.Equal(view, f.cmbView.SelectedIndex)
+            Assert.Equal(1, f.cmbView.SelectedIndex)
         End Using
     End Sub
 End Class
